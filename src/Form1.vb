@@ -146,7 +146,7 @@ Public Class Form1
             End If
 
             'Check for dataPoint (point) click
-            If resultA.ChartElementType = ChartElementType.DataPoint Then
+            If resultA.ChartElementType = ChartElementType.DataPoint AndAlso resultA.Series Is Chart1.Series(0) Then
                 'Retrieve selected datapoint and corresponding position 
                 selectedDataPointA = CType(resultA.Object, DataPoint)
                 ' Must be set before BindControls, which reads it.
@@ -180,7 +180,7 @@ Public Class Form1
             End If
 
             'Check for dataPoint (point) click
-            If resultB.ChartElementType = ChartElementType.DataPoint Then
+            If resultB.ChartElementType = ChartElementType.DataPoint AndAlso resultB.Series Is Chart1.Series(1) Then
                 'Retrieve selected datapoint and corresponding position 
                 selectedDataPointB = CType(resultB.Object, DataPoint)
                 selectedSerie = resultB.Series
@@ -207,14 +207,10 @@ Public Class Form1
             '*CANAL A*
             ' Retrieve X and Y values from the mouse position
 
-            If selectedDataPointA Is Nothing Then
-                ' A drag only happens after MouseDown has picked a point.
-                Exit Sub
-            End If
-
+            ' A drag only happens after MouseDown has picked a point.
             ' A left release keeps the selection, but nothing moves without the left button held,
             ' and each MouseDown picks again.
-            If e.Button = MouseButtons.Left Then
+            If selectedDataPointA IsNot Nothing AndAlso e.Button = MouseButtons.Left Then
                 Dim A As Double = Chart1.ChartAreas(0).AxisX.PixelPositionToValue(e.X)
                 ' Clamps X to the designer axis range 0..24 and rounds to a whole hour. For
                 ' example, 25.3 becomes 25 and then 24.
@@ -233,8 +229,8 @@ Public Class Form1
                 ' 0..9 here.
                 pointsA(positionA) = selectedPointFA
 
-                ' Re-reads both lists into their bound controls and moves each binding source to
-                ' the dragged index, which also refreshes the index boxes.
+                ' Re-reads both lists into their bound controls and moves the dragged channel's
+                ' binding source to the dragged index, which also refreshes its index box.
                 ResumeLiaison()
                 ' Changing a DataPoint alone does not repaint the chart.
                 Chart1.Invalidate()
@@ -276,9 +272,7 @@ Public Class Form1
     ''' </summary>
     Private Sub Chart1_MouseUp(sender As Object, e As MouseEventArgs) Handles Chart1.MouseUp
         '*** METHODE 1 et 2 ***
-        If selectedDataPointA Is Nothing Then Exit Sub
-
-        If e.Button = MouseButtons.Right Then
+        If selectedDataPointA IsNot Nothing AndAlso e.Button = MouseButtons.Right Then
             selectedDataPointA.IsValueShownAsLabel = True
 
             'Set the array equal to the datapoint at given position
@@ -336,11 +330,11 @@ Public Class Form1
         'Resume binding
         BindingSourceA.ResetBindings(True)
         'Set position in binding source
-        BindingSourceA.Position = positionA
+        If positionA >= 0 Then BindingSourceA.Position = positionA
 
         BindingSourceB.ResetBindings(True)
         'Set position in binding source
-        BindingSourceB.Position = positionB
+        If positionB >= 0 Then BindingSourceB.Position = positionB
 
     End Sub
    
