@@ -15,8 +15,8 @@ Public Class Form1
     Dim positionA As Integer = 0
     Dim selectedPointFB As PointF = New PointF
     Dim positionB As Integer = 0
-    Dim selectedDataPointA As New DataPoint
-    Dim selectedDataPointB As New DataPoint
+    Dim selectedDataPointA As DataPoint
+    Dim selectedDataPointB As DataPoint
     Dim position As Integer = 0
     Dim selectedSerie As Series = Nothing
 
@@ -127,6 +127,8 @@ Public Class Form1
 
     Private Sub Chart1_MouseDown(sender As Object, e As MouseEventArgs) Handles Chart1.MouseDown
         '*** METHODE 1 et 2 ***
+        ' A right press keeps the selection for MouseUp to commit.
+        If e.Button = MouseButtons.Right Then Exit Sub
 
         'CANAL A (PointA)
         ''''''''''''''''''''
@@ -209,7 +211,7 @@ Public Class Form1
 
             ' A drag only happens after MouseDown has picked a point.
             ' A left release keeps the selection, but nothing moves without the left button held,
-            ' and each MouseDown picks again.
+            ' and each left press picks again.
             If selectedDataPointA IsNot Nothing AndAlso e.Button = MouseButtons.Left Then
                 Dim A As Double = Chart1.ChartAreas(0).AxisX.PixelPositionToValue(e.X)
                 ' Clamps X to the designer axis range 0..24 and rounds to a whole hour. For

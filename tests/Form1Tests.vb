@@ -91,10 +91,11 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub RightClick_ClearsTheSelection()
+    Public Sub RightClick_CommitsAndClearsTheSelection()
         Mouse("MouseDown", MouseButtons.Left, 11, 1300)
         Mouse("MouseDown", MouseButtons.Right, 11, 1300)
         Mouse("MouseUp", MouseButtons.Right, 11, 1300)
+        Assert.Equal({"2", "11", "1300"}, {form.txtIndexA.Text, form.txtXA.Text, form.txtYA.Text})
         Mouse("MouseMove", MouseButtons.Left, 12, 2000)
         Assert.Equal(New PointF(11, 1300), form.ListBoxA.Items(2))
         Assert.Equal(New PointF(13, 1300), form.ListBoxB.Items(2))
