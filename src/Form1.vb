@@ -192,7 +192,7 @@ Public Class Form1
                 positionB = resultB.PointIndex
 
                 Try
-                    selectedPointFB = New PointF(selectedDataPointB.XValue, selectedDataPointB.YValues(1))
+                    selectedPointFB = New PointF(selectedDataPointB.XValue, selectedDataPointB.YValues(0))
                 Catch ex As Exception
 
                 End Try
