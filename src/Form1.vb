@@ -340,7 +340,7 @@ Public Class Form1
 
     End Sub
    
-    Private Sub BindingSource1_PositionChanged(sender As Object, e As EventArgs) Handles BindingSourceA.PositionChanged
+    Private Sub BindingSourceA_PositionChanged(sender As Object, e As EventArgs) Handles BindingSourceA.PositionChanged
         ' Raised both by list selection and by the Position set in ResumeLiaison.
         txtIndexA.Text = BindingSourceA.Position.ToString()
     End Sub
