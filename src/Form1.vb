@@ -213,17 +213,17 @@ Public Class Form1
             ' A left release keeps the selection, but nothing moves without the left button held,
             ' and each left press picks again.
             If selectedDataPointA IsNot Nothing AndAlso e.Button = MouseButtons.Left Then
-                Dim A As Double = Chart1.ChartAreas(0).AxisX.PixelPositionToValue(e.X)
+                Dim X As Double = Chart1.ChartAreas(0).AxisX.PixelPositionToValue(e.X)
                 ' Clamps X to the designer axis range 0..24 and rounds to a whole hour. For
                 ' example, 25.3 becomes 25 and then 24.
-                A = Math.Round(Math.Max(A, Chart1.ChartAreas(0).AxisX.Minimum), 0)
-                A = Math.Round(Math.Min(A, Chart1.ChartAreas(0).AxisX.Maximum), 0)
+                X = Math.Round(Math.Max(X, Chart1.ChartAreas(0).AxisX.Minimum), 0)
+                X = Math.Round(Math.Min(X, Chart1.ChartAreas(0).AxisX.Maximum), 0)
                 Dim Y As Double = Chart1.ChartAreas(0).AxisY.PixelPositionToValue(e.Y)
                 ' Clamps Y to 0..4095 and rounds. For example, -12.6 becomes 0, and 1300.4 becomes
                 ' 1300.
                 Y = Math.Round(Math.Max(Y, Chart1.ChartAreas(0).AxisY.Minimum), 0)
                 Y = Math.Round(Math.Min(Y, Chart1.ChartAreas(0).AxisY.Maximum), 0)
-                selectedDataPointA.XValue = A
+                selectedDataPointA.XValue = X
                 selectedDataPointA.YValues(0) = Y
                 selectedPointFA = New PointF(selectedDataPointA.XValue, selectedDataPointA.YValues(0))
 
@@ -245,13 +245,13 @@ Public Class Form1
             End If
 
             If e.Button = MouseButtons.Left Then
-                Dim A As Double = Chart1.ChartAreas(0).AxisX.PixelPositionToValue(e.X)
-                A = Math.Round(Math.Max(A, Chart1.ChartAreas(0).AxisX.Minimum), 0)
-                A = Math.Round(Math.Min(A, Chart1.ChartAreas(0).AxisX.Maximum), 0)
+                Dim X As Double = Chart1.ChartAreas(0).AxisX.PixelPositionToValue(e.X)
+                X = Math.Round(Math.Max(X, Chart1.ChartAreas(0).AxisX.Minimum), 0)
+                X = Math.Round(Math.Min(X, Chart1.ChartAreas(0).AxisX.Maximum), 0)
                 Dim Y As Double = Chart1.ChartAreas(0).AxisY.PixelPositionToValue(e.Y)
                 Y = Math.Round(Math.Max(Y, Chart1.ChartAreas(0).AxisY.Minimum), 0)
                 Y = Math.Round(Math.Min(Y, Chart1.ChartAreas(0).AxisY.Maximum), 0)
-                selectedDataPointB.XValue = A
+                selectedDataPointB.XValue = X
                 selectedDataPointB.YValues(0) = Y
                 selectedPointFB = New PointF(selectedDataPointB.XValue, selectedDataPointB.YValues(0))
 
