@@ -30,8 +30,6 @@ Public Class Form1
     ''' </summary>
     Private Sub GetData()
 
-        Dim rnd As New Random
-
         ' Canal A 
 
         '*** METHODE 1 - BINDINGSOURCE ***
